@@ -1,9 +1,6 @@
 ' Stand-in for the outside ActiveX gauge control that Form1 hosts (no COM here, and Mono's AxHost
 ' cannot create a window). It draws no gauges: each element named in a call is shown as a Label
 ' child, named after the element, holding that element's newest value.
-Imports System.ComponentModel
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace AxBGV2ActiveXTrialLib
 
